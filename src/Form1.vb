@@ -27,19 +27,21 @@ Public Class Form1
     End Sub
 
     Private Sub CalcButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalcButton.Click
-        ' Calculation runs only when all four inputs are non-empty; otherwise the previous results
-        ' stay on screen.
-        If StockPrice.Text = "" Then
+        ' Calculation runs only when all four inputs are numbers and a direction is chosen; otherwise
+        ' the previous results stay on screen.
+        If Not IsNumeric(StockPrice.Text) Then
             'Do Nothing
-        ElseIf StopLossPrice.Text = "" Then
+        ElseIf Not IsNumeric(StopLossPrice.Text) Then
             'Do Nothing
-        ElseIf PortfolioValue.Text = "" Then
+        ElseIf Not IsNumeric(PortfolioValue.Text) Then
             'Do Nothing
-        ElseIf MaxLoss.Text = "" Then
+        ElseIf Not IsNumeric(MaxLoss.Text) Then
             'DO Nothing
+        ElseIf Direction.Text <> "Long" And Direction.Text <> "Short" Then
+            'Do Nothing
         Else
 
-            ' CDbl parses with the current culture and throws on non-numeric text.
+            ' CDbl parses with the current culture.
             stpr = CDbl(StockPrice.Text)
             stls = CDbl(StopLossPrice.Text)
             pv = CDbl(PortfolioValue.Text)
@@ -49,9 +51,7 @@ Public Class Form1
             'Basically if the stock is becoming cheaper Qty += and vice versa
             'This adjusts the calculations for long and short trades
             If Direction.Text = "Long" Then
-                ' With "Choose One" or any other text, diff keeps the last calculation's value, or
-                ' 0 on the first click. Equal prices also give 0, and ml / diff then yields
-                ' Infinity or NaN.
+                ' Equal prices give 0, and ml / diff then yields Infinity or NaN.
                 diff = stpr - stls
             End If
             If Direction.Text = "Short" Then

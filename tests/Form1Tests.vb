@@ -47,14 +47,18 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub CalculateWithAnEmptyInputKeepsEarlierResults()
-        Using form = Calculate("10", "9", "50000", "250", "Long")
-            Box(form, "StockPrice").Text = "20"
-            Box(form, "MaxLoss").Text = ""
-            CType(Box(form, "CalcButton"), Button).PerformClick()
-            Assert.Equal("250", Box(form, "Shares").Text)
-            Assert.Equal("$2500", Box(form, "ParcelSize").Text)
-        End Using
+    Public Sub CalculateWithAnEmptyOrInvalidInputKeepsEarlierResults()
+        ' An empty box, text that is no number, or no direction chosen: Calculate changes nothing.
+        For Each bad In {"MaxLoss=", "MaxLoss=25x", "Direction=Choose One"}
+            Using form = Calculate("10", "9", "50000", "250", "Long")
+                Box(form, "StockPrice").Text = "20"
+                Box(form, bad.Split("="c)(0)).Text = bad.Split("="c)(1)
+                CType(Box(form, "CalcButton"), Button).PerformClick()
+                Assert.Equal("250", Box(form, "Shares").Text)
+                Assert.Equal("$2500", Box(form, "ParcelSize").Text)
+                Assert.Equal("5%", Box(form, "ParcelPercentage").Text)
+            End Using
+        Next
     End Sub
 
     <Fact>
