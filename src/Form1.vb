@@ -61,7 +61,7 @@ Public Class Form1
             'Based on Static Shares and Prices, we Calculate...
             s = Math.Round((ml / diff), 0)              'Shares
             ' s is rounded half-to-even before use, so mr can differ from ml. E.g. price 10, stop
-            ' 9, loss 250: diff 1, s 250, mr 250, ps 2500.
+            ' 8, loss 5: diff 2, s 2, mr 4, ps 20.
             mr = Math.Round((s * diff), 2)              'Max Risk
             ps = Math.Round((s * stpr), 2)              'Parcel Size
 
